@@ -1,0 +1,4 @@
+Partial Public Class AllControlsTest
+	Inherits System.Windows.Forms.Form
+
+End Class
