@@ -1,4 +1,0 @@
-Partial Public Class AllControlsTest
-	Inherits System.Windows.Forms.Form
-
-End Class
