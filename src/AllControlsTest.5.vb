@@ -35,10 +35,11 @@ Partial Public Class AllControlsTest
     End Sub
 
     ''' <summary>
-    ''' SkinPPObj must be set before the form loads, or these calls throw NullReferenceException.
+    ''' Without SkinPPObj the form is left unskinned.
     ''' Reading Handle creates the bar's window if it does not exist yet.
     ''' </summary>
     Private Sub AllControlsTest_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If SkinPPObj Is Nothing Then Exit Sub
         'SetWindowResID只是替换了控件绘制的函数，所以不必一定保存下下面返回值
         SkinPPObj.SetWindowResID(ColorProgress.Handle.ToInt32, 100)
         SkinPPObj.SetWindowResID(ShowTextProgressColor.Handle.ToInt32, 101)

@@ -30,6 +30,15 @@ Public Class AllControlsTestTests
     End Sub
 
     <Fact>
+    Public Sub Start_WithoutSkinObject_ShowsTheFormUnskinned()
+        Using form As New AllControlsTest()
+            form.Show()
+
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StepProgress_MovesEachOfTheFiveBarsBy10()
         Using form As AllControlsTest = ShowForm(New SkinPPDotNetClass())
             form.tabControl1.SelectedTab = form.Progresses1
