@@ -31,9 +31,7 @@ Public Class AllControlsTestTests
 
     <Fact>
     Public Sub Start_WithoutSkinObject_ShowsTheFormUnskinned()
-        Using form As New AllControlsTest()
-            form.Show()
-
+        Using form As AllControlsTest = ShowForm(Nothing)
             Assert.True(form.Visible)
         End Using
     End Sub
