@@ -168,12 +168,12 @@ Partial Public Class AllControlsTest
 		Me.tabPage15 = New System.Windows.Forms.TabPage
 		Me.tabPage16 = New System.Windows.Forms.TabPage
 		Me.CommonDialogs = New System.Windows.Forms.TabPage
-		Me.PrintPreviewDialog = New System.Windows.Forms.Button
-		Me.ColorDialog = New System.Windows.Forms.Button
-		Me.FontDialog = New System.Windows.Forms.Button
-		Me.FolderBrowserDialog = New System.Windows.Forms.Button
-		Me.SaveFileDialog = New System.Windows.Forms.Button
-		Me.OpenFileDialog = New System.Windows.Forms.Button
+		Me.PrintPreviewDialogButton = New System.Windows.Forms.Button
+		Me.ColorDialogButton = New System.Windows.Forms.Button
+		Me.FontDialogButton = New System.Windows.Forms.Button
+		Me.FolderBrowserDialogButton = New System.Windows.Forms.Button
+		Me.SaveFileDialogButton = New System.Windows.Forms.Button
+		Me.OpenFileDialogButton = New System.Windows.Forms.Button
 		Me.CloseThis = New System.Windows.Forms.Button
 		Me.tabControl1.SuspendLayout()
 		Me.Buttons.SuspendLayout()
@@ -1649,12 +1649,12 @@ Partial Public Class AllControlsTest
 		'
 		'CommonDialogs
 		'
-		Me.CommonDialogs.Controls.Add(Me.PrintPreviewDialog)
-		Me.CommonDialogs.Controls.Add(Me.ColorDialog)
-		Me.CommonDialogs.Controls.Add(Me.FontDialog)
-		Me.CommonDialogs.Controls.Add(Me.FolderBrowserDialog)
-		Me.CommonDialogs.Controls.Add(Me.SaveFileDialog)
-		Me.CommonDialogs.Controls.Add(Me.OpenFileDialog)
+		Me.CommonDialogs.Controls.Add(Me.PrintPreviewDialogButton)
+		Me.CommonDialogs.Controls.Add(Me.ColorDialogButton)
+		Me.CommonDialogs.Controls.Add(Me.FontDialogButton)
+		Me.CommonDialogs.Controls.Add(Me.FolderBrowserDialogButton)
+		Me.CommonDialogs.Controls.Add(Me.SaveFileDialogButton)
+		Me.CommonDialogs.Controls.Add(Me.OpenFileDialogButton)
 		Me.CommonDialogs.Location = New System.Drawing.Point(4, 21)
 		Me.CommonDialogs.Name = "CommonDialogs"
 		Me.CommonDialogs.Size = New System.Drawing.Size(680, 431)
@@ -1662,53 +1662,53 @@ Partial Public Class AllControlsTest
 		Me.CommonDialogs.Text = "CommonDialog"
 		Me.CommonDialogs.Visible = False
 		'
-		'PrintPreviewDialog
+		'PrintPreviewDialogButton
 		'
-		Me.PrintPreviewDialog.Location = New System.Drawing.Point(48, 280)
-		Me.PrintPreviewDialog.Name = "PrintPreviewDialog"
-		Me.PrintPreviewDialog.Size = New System.Drawing.Size(168, 32)
-		Me.PrintPreviewDialog.TabIndex = 6
-		Me.PrintPreviewDialog.Text = "PrintPreviewDialog"
+		Me.PrintPreviewDialogButton.Location = New System.Drawing.Point(48, 280)
+		Me.PrintPreviewDialogButton.Name = "PrintPreviewDialogButton"
+		Me.PrintPreviewDialogButton.Size = New System.Drawing.Size(168, 32)
+		Me.PrintPreviewDialogButton.TabIndex = 6
+		Me.PrintPreviewDialogButton.Text = "PrintPreviewDialog"
 		'
-		'ColorDialog
+		'ColorDialogButton
 		'
-		Me.ColorDialog.Location = New System.Drawing.Point(48, 232)
-		Me.ColorDialog.Name = "ColorDialog"
-		Me.ColorDialog.Size = New System.Drawing.Size(168, 32)
-		Me.ColorDialog.TabIndex = 4
-		Me.ColorDialog.Text = "ColorDialog"
+		Me.ColorDialogButton.Location = New System.Drawing.Point(48, 232)
+		Me.ColorDialogButton.Name = "ColorDialogButton"
+		Me.ColorDialogButton.Size = New System.Drawing.Size(168, 32)
+		Me.ColorDialogButton.TabIndex = 4
+		Me.ColorDialogButton.Text = "ColorDialog"
 		'
-		'FontDialog
+		'FontDialogButton
 		'
-		Me.FontDialog.Location = New System.Drawing.Point(48, 184)
-		Me.FontDialog.Name = "FontDialog"
-		Me.FontDialog.Size = New System.Drawing.Size(168, 32)
-		Me.FontDialog.TabIndex = 3
-		Me.FontDialog.Text = "FontDialog"
+		Me.FontDialogButton.Location = New System.Drawing.Point(48, 184)
+		Me.FontDialogButton.Name = "FontDialogButton"
+		Me.FontDialogButton.Size = New System.Drawing.Size(168, 32)
+		Me.FontDialogButton.TabIndex = 3
+		Me.FontDialogButton.Text = "FontDialog"
 		'
-		'FolderBrowserDialog
+		'FolderBrowserDialogButton
 		'
-		Me.FolderBrowserDialog.Location = New System.Drawing.Point(48, 136)
-		Me.FolderBrowserDialog.Name = "FolderBrowserDialog"
-		Me.FolderBrowserDialog.Size = New System.Drawing.Size(168, 32)
-		Me.FolderBrowserDialog.TabIndex = 2
-		Me.FolderBrowserDialog.Text = "FolderBrowserDialog"
+		Me.FolderBrowserDialogButton.Location = New System.Drawing.Point(48, 136)
+		Me.FolderBrowserDialogButton.Name = "FolderBrowserDialogButton"
+		Me.FolderBrowserDialogButton.Size = New System.Drawing.Size(168, 32)
+		Me.FolderBrowserDialogButton.TabIndex = 2
+		Me.FolderBrowserDialogButton.Text = "FolderBrowserDialog"
 		'
-		'SaveFileDialog
+		'SaveFileDialogButton
 		'
-		Me.SaveFileDialog.Location = New System.Drawing.Point(48, 88)
-		Me.SaveFileDialog.Name = "SaveFileDialog"
-		Me.SaveFileDialog.Size = New System.Drawing.Size(168, 32)
-		Me.SaveFileDialog.TabIndex = 1
-		Me.SaveFileDialog.Text = "SaveFileDialog"
+		Me.SaveFileDialogButton.Location = New System.Drawing.Point(48, 88)
+		Me.SaveFileDialogButton.Name = "SaveFileDialogButton"
+		Me.SaveFileDialogButton.Size = New System.Drawing.Size(168, 32)
+		Me.SaveFileDialogButton.TabIndex = 1
+		Me.SaveFileDialogButton.Text = "SaveFileDialog"
 		'
-		'OpenFileDialog
+		'OpenFileDialogButton
 		'
-		Me.OpenFileDialog.Location = New System.Drawing.Point(48, 40)
-		Me.OpenFileDialog.Name = "OpenFileDialog"
-		Me.OpenFileDialog.Size = New System.Drawing.Size(168, 32)
-		Me.OpenFileDialog.TabIndex = 0
-		Me.OpenFileDialog.Text = "OpenFileDialog"
+		Me.OpenFileDialogButton.Location = New System.Drawing.Point(48, 40)
+		Me.OpenFileDialogButton.Name = "OpenFileDialogButton"
+		Me.OpenFileDialogButton.Size = New System.Drawing.Size(168, 32)
+		Me.OpenFileDialogButton.TabIndex = 0
+		Me.OpenFileDialogButton.Text = "OpenFileDialog"
 		'
 		'CloseThis
 		'

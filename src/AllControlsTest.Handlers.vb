@@ -10,27 +10,27 @@ Partial Public Class AllControlsTest
 
     '系统CommonDialog
 
-    Private Sub OpenFileDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileDialog.Click
+    Private Sub OpenFileDialogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenFileDialogButton.Click
         openFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub SaveFileDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileDialog.Click
+    Private Sub SaveFileDialogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFileDialogButton.Click
         saveFileDialog1.ShowDialog()
     End Sub
 
-    Private Sub FolderBrowserDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderBrowserDialog.Click
+    Private Sub FolderBrowserDialogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FolderBrowserDialogButton.Click
         folderBrowserDialog1.ShowDialog()
     End Sub
 
-    Private Sub FontDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontDialog.Click
+    Private Sub FontDialogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontDialogButton.Click
         fontDialog1.ShowDialog()
     End Sub
 
-    Private Sub ColorDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorDialog.Click
+    Private Sub ColorDialogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorDialogButton.Click
         colorDialog1.ShowDialog()
     End Sub
 
-    Private Sub PrintPreviewDialog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewDialog.Click
+    Private Sub PrintPreviewDialogButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewDialogButton.Click
         printPreviewDialog1.ShowDialog()
     End Sub
 

@@ -3,16 +3,15 @@ Partial Public Class AllControlsTest
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' These six are Buttons, not dialogs, despite their names. The dialog components they open are
-    ''' declared separately further down (folderBrowserDialog1 to printPreviewDialog1). Keep the two
-    ''' sets apart when renaming.
+    ''' These six Buttons open the dialog components declared further down (folderBrowserDialog1 to
+    ''' printPreviewDialog1).
     ''' </summary>
-    Friend WithEvents PrintPreviewDialog As System.Windows.Forms.Button
-    Friend WithEvents ColorDialog As System.Windows.Forms.Button
-    Friend WithEvents FontDialog As System.Windows.Forms.Button
-    Friend WithEvents FolderBrowserDialog As System.Windows.Forms.Button
-    Friend WithEvents SaveFileDialog As System.Windows.Forms.Button
-    Friend WithEvents OpenFileDialog As System.Windows.Forms.Button
+    Friend WithEvents PrintPreviewDialogButton As System.Windows.Forms.Button
+    Friend WithEvents ColorDialogButton As System.Windows.Forms.Button
+    Friend WithEvents FontDialogButton As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialogButton As System.Windows.Forms.Button
+    Friend WithEvents SaveFileDialogButton As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialogButton As System.Windows.Forms.Button
 #Region " Windows 寓璕極楷 "
 
 	Public Sub New()

@@ -76,12 +76,12 @@ Public Class AllControlsTestTests
         Using form As AllControlsTest = ShowForm(New SkinPPDotNetClass())
             form.tabControl1.SelectedTab = form.CommonDialogs
             Dim cases As New Dictionary(Of Button, Component) From {
-                {form.OpenFileDialog, form.openFileDialog1},
-                {form.SaveFileDialog, form.saveFileDialog1},
-                {form.FolderBrowserDialog, form.folderBrowserDialog1},
-                {form.FontDialog, form.fontDialog1},
-                {form.ColorDialog, form.colorDialog1},
-                {form.PrintPreviewDialog, form.printPreviewDialog1}}
+                {form.OpenFileDialogButton, form.openFileDialog1},
+                {form.SaveFileDialogButton, form.saveFileDialog1},
+                {form.FolderBrowserDialogButton, form.folderBrowserDialog1},
+                {form.FontDialogButton, form.fontDialog1},
+                {form.ColorDialogButton, form.colorDialog1},
+                {form.PrintPreviewDialogButton, form.printPreviewDialog1}}
             For Each pair As KeyValuePair(Of Button, Component) In cases
                 Assert.Same(DialogWindow(pair.Value), WindowShownBy(pair.Key, form))
             Next
