@@ -43,7 +43,7 @@ Partial Public Class AllControlsTest
 		Me.RadioDisabled = New System.Windows.Forms.RadioButton
 		Me.RightRadio = New System.Windows.Forms.RadioButton
 		Me.LeftRadio = New System.Windows.Forms.RadioButton
-		Me.CheckBox = New System.Windows.Forms.GroupBox
+		Me.CheckBoxes = New System.Windows.Forms.GroupBox
 		Me.GetCheckBox = New System.Windows.Forms.Button
 		Me.SetCheckBox = New System.Windows.Forms.Button
 		Me.SystemCheck = New System.Windows.Forms.CheckBox
@@ -136,7 +136,7 @@ Partial Public Class AllControlsTest
 		Me.textBox3 = New System.Windows.Forms.TextBox
 		Me.textBox2 = New System.Windows.Forms.TextBox
 		Me.textBox1 = New System.Windows.Forms.TextBox
-		Me.RichTextBox = New System.Windows.Forms.GroupBox
+		Me.RichTextBoxes = New System.Windows.Forms.GroupBox
 		Me.ListBoxs = New System.Windows.Forms.GroupBox
 		Me.DataGrids = New System.Windows.Forms.TabPage
 		Me.splitter2 = New System.Windows.Forms.Splitter
@@ -178,7 +178,7 @@ Partial Public Class AllControlsTest
 		Me.tabControl1.SuspendLayout()
 		Me.Buttons.SuspendLayout()
 		Me.RadioBox.SuspendLayout()
-		Me.CheckBox.SuspendLayout()
+		Me.CheckBoxes.SuspendLayout()
 		Me.Statics.SuspendLayout()
 		Me.Panel.SuspendLayout()
 		Me.Progresses1.SuspendLayout()
@@ -258,7 +258,7 @@ Partial Public Class AllControlsTest
 		'Buttons
 		'
 		Me.Buttons.Controls.Add(Me.RadioBox)
-		Me.Buttons.Controls.Add(Me.CheckBox)
+		Me.Buttons.Controls.Add(Me.CheckBoxes)
 		Me.Buttons.Controls.Add(Me.ImageDisabled)
 		Me.Buttons.Controls.Add(Me.ImageButton)
 		Me.Buttons.Controls.Add(Me.SystemStyle)
@@ -372,23 +372,23 @@ Partial Public Class AllControlsTest
 		Me.LeftRadio.TabStop = True
 		Me.LeftRadio.Text = "LeftRadio"
 		'
-		'CheckBox
+		'CheckBoxes
 		'
-		Me.CheckBox.Controls.Add(Me.GetCheckBox)
-		Me.CheckBox.Controls.Add(Me.SetCheckBox)
-		Me.CheckBox.Controls.Add(Me.SystemCheck)
-		Me.CheckBox.Controls.Add(Me.PopupCheckBox)
-		Me.CheckBox.Controls.Add(Me.FlatCheckBox)
-		Me.CheckBox.Controls.Add(Me.CheckDisabled)
-		Me.CheckBox.Controls.Add(Me.ThreeStateCheck)
-		Me.CheckBox.Controls.Add(Me.RightCheckBox)
-		Me.CheckBox.Controls.Add(Me.LeftCheckBox)
-		Me.CheckBox.Location = New System.Drawing.Point(216, 8)
-		Me.CheckBox.Name = "CheckBox"
-		Me.CheckBox.Size = New System.Drawing.Size(192, 416)
-		Me.CheckBox.TabIndex = 8
-		Me.CheckBox.TabStop = False
-		Me.CheckBox.Text = "CheckBox"
+		Me.CheckBoxes.Controls.Add(Me.GetCheckBox)
+		Me.CheckBoxes.Controls.Add(Me.SetCheckBox)
+		Me.CheckBoxes.Controls.Add(Me.SystemCheck)
+		Me.CheckBoxes.Controls.Add(Me.PopupCheckBox)
+		Me.CheckBoxes.Controls.Add(Me.FlatCheckBox)
+		Me.CheckBoxes.Controls.Add(Me.CheckDisabled)
+		Me.CheckBoxes.Controls.Add(Me.ThreeStateCheck)
+		Me.CheckBoxes.Controls.Add(Me.RightCheckBox)
+		Me.CheckBoxes.Controls.Add(Me.LeftCheckBox)
+		Me.CheckBoxes.Location = New System.Drawing.Point(216, 8)
+		Me.CheckBoxes.Name = "CheckBoxes"
+		Me.CheckBoxes.Size = New System.Drawing.Size(192, 416)
+		Me.CheckBoxes.TabIndex = 8
+		Me.CheckBoxes.TabStop = False
+		Me.CheckBoxes.Text = "CheckBox"
 		'
 		'GetCheckBox
 		'
@@ -1144,7 +1144,7 @@ Partial Public Class AllControlsTest
 		Me.WindowWithScrollBar.Controls.Add(Me.richTextBox2)
 		Me.WindowWithScrollBar.Controls.Add(Me.richTextBox1)
 		Me.WindowWithScrollBar.Controls.Add(Me.Edits)
-		Me.WindowWithScrollBar.Controls.Add(Me.RichTextBox)
+		Me.WindowWithScrollBar.Controls.Add(Me.RichTextBoxes)
 		Me.WindowWithScrollBar.Controls.Add(Me.ListBoxs)
 		Me.WindowWithScrollBar.Location = New System.Drawing.Point(4, 21)
 		Me.WindowWithScrollBar.Name = "WindowWithScrollBar"
@@ -1342,14 +1342,14 @@ Partial Public Class AllControlsTest
 		Me.textBox1.TabIndex = 0
 		Me.textBox1.Text = "BorderStyle:Fixed3D"
 		'
-		'RichTextBox
+		'RichTextBoxes
 		'
-		Me.RichTextBox.Location = New System.Drawing.Point(240, 8)
-		Me.RichTextBox.Name = "RichTextBox"
-		Me.RichTextBox.Size = New System.Drawing.Size(224, 216)
-		Me.RichTextBox.TabIndex = 3
-		Me.RichTextBox.TabStop = False
-		Me.RichTextBox.Text = "RichTextBox"
+		Me.RichTextBoxes.Location = New System.Drawing.Point(240, 8)
+		Me.RichTextBoxes.Name = "RichTextBoxes"
+		Me.RichTextBoxes.Size = New System.Drawing.Size(224, 216)
+		Me.RichTextBoxes.TabIndex = 3
+		Me.RichTextBoxes.TabStop = False
+		Me.RichTextBoxes.Text = "RichTextBox"
 		'
 		'ListBoxs
 		'
@@ -1730,7 +1730,7 @@ Partial Public Class AllControlsTest
 		Me.tabControl1.ResumeLayout(False)
 		Me.Buttons.ResumeLayout(False)
 		Me.RadioBox.ResumeLayout(False)
-		Me.CheckBox.ResumeLayout(False)
+		Me.CheckBoxes.ResumeLayout(False)
 		Me.Statics.ResumeLayout(False)
 		Me.Panel.ResumeLayout(False)
 		Me.Progresses1.ResumeLayout(False)

@@ -59,12 +59,7 @@ Partial Public Class AllControlsTest
     Friend WithEvents splitter2 As System.Windows.Forms.Splitter
 	Friend WithEvents DataGrids As System.Windows.Forms.TabPage
 	Friend WithEvents ListBoxs As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' This GroupBox shares its name with the RichTextBox type. Inside this class the bare name
-    ''' resolves to the field. Any reference to the control type must therefore stay fully
-    ''' qualified, as in the richTextBox1 and richTextBox2 declarations below.
-    ''' </summary>
-    Friend WithEvents RichTextBox As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBoxes As System.Windows.Forms.GroupBox
     Friend WithEvents textBox1 As System.Windows.Forms.TextBox
     Friend WithEvents textBox2 As System.Windows.Forms.TextBox
     Friend WithEvents textBox3 As System.Windows.Forms.TextBox
@@ -166,11 +161,7 @@ Partial Public Class AllControlsTest
     Friend WithEvents RadioDisabled As System.Windows.Forms.RadioButton
     Friend WithEvents RightRadio As System.Windows.Forms.RadioButton
     Friend WithEvents LeftRadio As System.Windows.Forms.RadioButton
-    ''' <summary>
-    ''' As with RichTextBox, this GroupBox hides the CheckBox type name inside the class. The
-    ''' CheckBox fields below work only because their type is written fully qualified.
-    ''' </summary>
-    Friend WithEvents CheckBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBoxes As System.Windows.Forms.GroupBox
     Friend WithEvents GetCheckBox As System.Windows.Forms.Button
 	''' <summary>
 	''' Progresses is a GroupBox, while Progresses1 further down is a TabPage. The suffix is the
