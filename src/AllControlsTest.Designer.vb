@@ -101,13 +101,13 @@ Partial Public Class AllControlsTest
 		Me.StartAni = New System.Windows.Forms.Button
 		Me.Progresses = New System.Windows.Forms.GroupBox
 		Me.ShowTextProgressColor = New System.Windows.Forms.ProgressBar
-		Me.ShowTextProgress2 = New System.Windows.Forms.Label
-		Me.subsection = New System.Windows.Forms.Label
+		Me.ShowTextProgressColorLabel = New System.Windows.Forms.Label
+		Me.SubsectionProgressLabel = New System.Windows.Forms.Label
 		Me.SubsectionProgress = New System.Windows.Forms.ProgressBar
 		Me.ShowTextProgressImage = New System.Windows.Forms.ProgressBar
-		Me.ShowTextProgressLabel = New System.Windows.Forms.Label
+		Me.ShowTextProgressImageLabel = New System.Windows.Forms.Label
 		Me.ColorProgressLabel = New System.Windows.Forms.Label
-		Me.ImageSmoothProgress = New System.Windows.Forms.Label
+		Me.SmoothProgressLabel = New System.Windows.Forms.Label
 		Me.ColorProgress = New System.Windows.Forms.ProgressBar
 		Me.SmoothProgress = New System.Windows.Forms.ProgressBar
 		Me.TrackBars = New System.Windows.Forms.GroupBox
@@ -982,13 +982,13 @@ Partial Public Class AllControlsTest
 		'Progresses
 		'
 		Me.Progresses.Controls.Add(Me.ShowTextProgressColor)
-		Me.Progresses.Controls.Add(Me.ShowTextProgress2)
-		Me.Progresses.Controls.Add(Me.subsection)
+		Me.Progresses.Controls.Add(Me.ShowTextProgressColorLabel)
+		Me.Progresses.Controls.Add(Me.SubsectionProgressLabel)
 		Me.Progresses.Controls.Add(Me.SubsectionProgress)
 		Me.Progresses.Controls.Add(Me.ShowTextProgressImage)
-		Me.Progresses.Controls.Add(Me.ShowTextProgressLabel)
+		Me.Progresses.Controls.Add(Me.ShowTextProgressImageLabel)
 		Me.Progresses.Controls.Add(Me.ColorProgressLabel)
-		Me.Progresses.Controls.Add(Me.ImageSmoothProgress)
+		Me.Progresses.Controls.Add(Me.SmoothProgressLabel)
 		Me.Progresses.Controls.Add(Me.ColorProgress)
 		Me.Progresses.Controls.Add(Me.SmoothProgress)
 		Me.Progresses.Location = New System.Drawing.Point(16, 16)
@@ -1006,21 +1006,21 @@ Partial Public Class AllControlsTest
 		Me.ShowTextProgressColor.TabIndex = 8
 		Me.ShowTextProgressColor.Value = 50
 		'
-		'ShowTextProgress2
+		'ShowTextProgressColorLabel
 		'
-		Me.ShowTextProgress2.Location = New System.Drawing.Point(16, 288)
-		Me.ShowTextProgress2.Name = "ShowTextProgress2"
-		Me.ShowTextProgress2.Size = New System.Drawing.Size(184, 16)
-		Me.ShowTextProgress2.TabIndex = 7
-		Me.ShowTextProgress2.Text = "ShowTextProgress - Color"
+		Me.ShowTextProgressColorLabel.Location = New System.Drawing.Point(16, 288)
+		Me.ShowTextProgressColorLabel.Name = "ShowTextProgressColorLabel"
+		Me.ShowTextProgressColorLabel.Size = New System.Drawing.Size(184, 16)
+		Me.ShowTextProgressColorLabel.TabIndex = 7
+		Me.ShowTextProgressColorLabel.Text = "ShowTextProgress - Color"
 		'
-		'subsection
+		'SubsectionProgressLabel
 		'
-		Me.subsection.Location = New System.Drawing.Point(16, 96)
-		Me.subsection.Name = "subsection"
-		Me.subsection.Size = New System.Drawing.Size(184, 16)
-		Me.subsection.TabIndex = 6
-		Me.subsection.Text = "ImageSubsectionProgress"
+		Me.SubsectionProgressLabel.Location = New System.Drawing.Point(16, 96)
+		Me.SubsectionProgressLabel.Name = "SubsectionProgressLabel"
+		Me.SubsectionProgressLabel.Size = New System.Drawing.Size(184, 16)
+		Me.SubsectionProgressLabel.TabIndex = 6
+		Me.SubsectionProgressLabel.Text = "ImageSubsectionProgress"
 		'
 		'SubsectionProgress
 		'
@@ -1038,13 +1038,13 @@ Partial Public Class AllControlsTest
 		Me.ShowTextProgressImage.TabIndex = 4
 		Me.ShowTextProgressImage.Value = 50
 		'
-		'ShowTextProgressLabel
+		'ShowTextProgressImageLabel
 		'
-		Me.ShowTextProgressLabel.Location = New System.Drawing.Point(16, 224)
-		Me.ShowTextProgressLabel.Name = "ShowTextProgressLabel"
-		Me.ShowTextProgressLabel.Size = New System.Drawing.Size(184, 16)
-		Me.ShowTextProgressLabel.TabIndex = 3
-		Me.ShowTextProgressLabel.Text = "ShowTextProgress - Image"
+		Me.ShowTextProgressImageLabel.Location = New System.Drawing.Point(16, 224)
+		Me.ShowTextProgressImageLabel.Name = "ShowTextProgressImageLabel"
+		Me.ShowTextProgressImageLabel.Size = New System.Drawing.Size(184, 16)
+		Me.ShowTextProgressImageLabel.TabIndex = 3
+		Me.ShowTextProgressImageLabel.Text = "ShowTextProgress - Image"
 		'
 		'ColorProgressLabel
 		'
@@ -1054,13 +1054,13 @@ Partial Public Class AllControlsTest
 		Me.ColorProgressLabel.TabIndex = 2
 		Me.ColorProgressLabel.Text = "ColorProgress"
 		'
-		'ImageSmoothProgress
+		'SmoothProgressLabel
 		'
-		Me.ImageSmoothProgress.Location = New System.Drawing.Point(16, 32)
-		Me.ImageSmoothProgress.Name = "ImageSmoothProgress"
-		Me.ImageSmoothProgress.Size = New System.Drawing.Size(184, 16)
-		Me.ImageSmoothProgress.TabIndex = 1
-		Me.ImageSmoothProgress.Text = "ImageSmoothProgress"
+		Me.SmoothProgressLabel.Location = New System.Drawing.Point(16, 32)
+		Me.SmoothProgressLabel.Name = "SmoothProgressLabel"
+		Me.SmoothProgressLabel.Size = New System.Drawing.Size(184, 16)
+		Me.SmoothProgressLabel.TabIndex = 1
+		Me.SmoothProgressLabel.Text = "ImageSmoothProgress"
 		'
 		'ColorProgress
 		'

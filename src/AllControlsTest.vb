@@ -109,11 +109,7 @@ Partial Public Class AllControlsTest
 	Friend WithEvents TrackBars As System.Windows.Forms.GroupBox
 	Friend WithEvents SmoothProgress As System.Windows.Forms.ProgressBar
 	Friend WithEvents ColorProgress As System.Windows.Forms.ProgressBar
-	''' <summary>
-	''' ImageSmoothProgress is a Label, not a ProgressBar. Code that sets Value or Maximum cannot
-	''' target it.
-	''' </summary>
-	Friend WithEvents ImageSmoothProgress As System.Windows.Forms.Label
+	Friend WithEvents SmoothProgressLabel As System.Windows.Forms.Label
 	Friend WithEvents tabPage3 As System.Windows.Forms.TabPage
 	Friend WithEvents tabPage4 As System.Windows.Forms.TabPage
 	Friend WithEvents tabPage15 As System.Windows.Forms.TabPage
@@ -123,7 +119,7 @@ Partial Public Class AllControlsTest
 	''' must be updated together if one is renamed.
 	''' </summary>
 	Friend WithEvents ColorProgressLabel As System.Windows.Forms.Label
-	Friend WithEvents ShowTextProgressLabel As System.Windows.Forms.Label
+	Friend WithEvents ShowTextProgressImageLabel As System.Windows.Forms.Label
 	Friend WithEvents ShowTextProgressImage As System.Windows.Forms.ProgressBar
 	Friend WithEvents SubsectionProgress As System.Windows.Forms.ProgressBar
 	''' <summary>
@@ -131,9 +127,9 @@ Partial Public Class AllControlsTest
 	''' the top of the class.
 	''' </summary>
 	Friend WithEvents CommonDialogs As System.Windows.Forms.TabPage
-	Friend WithEvents subsection As System.Windows.Forms.Label
+	Friend WithEvents SubsectionProgressLabel As System.Windows.Forms.Label
     Friend WithEvents CloseThis As System.Windows.Forms.Button
-    Friend WithEvents ShowTextProgress2 As System.Windows.Forms.Label
+    Friend WithEvents ShowTextProgressColorLabel As System.Windows.Forms.Label
     Friend WithEvents columnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents columnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents columnHeader3 As System.Windows.Forms.ColumnHeader
