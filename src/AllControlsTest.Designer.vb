@@ -81,7 +81,7 @@ Partial Public Class AllControlsTest
 		Me.NormalLabel = New System.Windows.Forms.Label
 		Me.Labels = New System.Windows.Forms.GroupBox
 		Me.LinkLabels = New System.Windows.Forms.GroupBox
-		Me.Progresses1 = New System.Windows.Forms.TabPage
+		Me.ProgressAndTrackBar = New System.Windows.Forms.TabPage
 		Me.comboBox3 = New System.Windows.Forms.ComboBox
 		Me.dateTimePicker2 = New System.Windows.Forms.DateTimePicker
 		Me.dateTimePicker1 = New System.Windows.Forms.DateTimePicker
@@ -181,7 +181,7 @@ Partial Public Class AllControlsTest
 		Me.CheckBoxes.SuspendLayout()
 		Me.Statics.SuspendLayout()
 		Me.Panel.SuspendLayout()
-		Me.Progresses1.SuspendLayout()
+		Me.ProgressAndTrackBar.SuspendLayout()
 		CType(Me.trackBar7, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.trackBar6, System.ComponentModel.ISupportInitialize).BeginInit()
 		CType(Me.trackBar5, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -244,7 +244,7 @@ Partial Public Class AllControlsTest
 		'
 		Me.tabControl1.Controls.Add(Me.Buttons)
 		Me.tabControl1.Controls.Add(Me.Statics)
-		Me.tabControl1.Controls.Add(Me.Progresses1)
+		Me.tabControl1.Controls.Add(Me.ProgressAndTrackBar)
 		Me.tabControl1.Controls.Add(Me.WindowWithScrollBar)
 		Me.tabControl1.Controls.Add(Me.DataGrids)
 		Me.tabControl1.Controls.Add(Me.TabControls)
@@ -757,34 +757,34 @@ Partial Public Class AllControlsTest
 		Me.LinkLabels.TabStop = False
 		Me.LinkLabels.Text = "LinkLabels"
 		'
-		'Progresses1
+		'ProgressAndTrackBar
 		'
-		Me.Progresses1.Controls.Add(Me.comboBox3)
-		Me.Progresses1.Controls.Add(Me.dateTimePicker2)
-		Me.Progresses1.Controls.Add(Me.dateTimePicker1)
-		Me.Progresses1.Controls.Add(Me.comboBox2)
-		Me.Progresses1.Controls.Add(Me.comboBox1)
-		Me.Progresses1.Controls.Add(Me.domainUpDown4)
-		Me.Progresses1.Controls.Add(Me.domainUpDown3)
-		Me.Progresses1.Controls.Add(Me.domainUpDown2)
-		Me.Progresses1.Controls.Add(Me.trackBar7)
-		Me.Progresses1.Controls.Add(Me.trackBar6)
-		Me.Progresses1.Controls.Add(Me.trackBar5)
-		Me.Progresses1.Controls.Add(Me.trackBar4)
-		Me.Progresses1.Controls.Add(Me.trackBar3)
-		Me.Progresses1.Controls.Add(Me.trackBar2)
-		Me.Progresses1.Controls.Add(Me.domainUpDown1)
-		Me.Progresses1.Controls.Add(Me.trackBar1)
-		Me.Progresses1.Controls.Add(Me.StartAni)
-		Me.Progresses1.Controls.Add(Me.Progresses)
-		Me.Progresses1.Controls.Add(Me.TrackBars)
-		Me.Progresses1.Controls.Add(Me.UpDowns)
-		Me.Progresses1.Location = New System.Drawing.Point(4, 21)
-		Me.Progresses1.Name = "Progresses1"
-		Me.Progresses1.Size = New System.Drawing.Size(680, 431)
-		Me.Progresses1.TabIndex = 2
-		Me.Progresses1.Text = "Progress & TrackBar"
-		Me.Progresses1.Visible = False
+		Me.ProgressAndTrackBar.Controls.Add(Me.comboBox3)
+		Me.ProgressAndTrackBar.Controls.Add(Me.dateTimePicker2)
+		Me.ProgressAndTrackBar.Controls.Add(Me.dateTimePicker1)
+		Me.ProgressAndTrackBar.Controls.Add(Me.comboBox2)
+		Me.ProgressAndTrackBar.Controls.Add(Me.comboBox1)
+		Me.ProgressAndTrackBar.Controls.Add(Me.domainUpDown4)
+		Me.ProgressAndTrackBar.Controls.Add(Me.domainUpDown3)
+		Me.ProgressAndTrackBar.Controls.Add(Me.domainUpDown2)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar7)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar6)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar5)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar4)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar3)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar2)
+		Me.ProgressAndTrackBar.Controls.Add(Me.domainUpDown1)
+		Me.ProgressAndTrackBar.Controls.Add(Me.trackBar1)
+		Me.ProgressAndTrackBar.Controls.Add(Me.StartAni)
+		Me.ProgressAndTrackBar.Controls.Add(Me.Progresses)
+		Me.ProgressAndTrackBar.Controls.Add(Me.TrackBars)
+		Me.ProgressAndTrackBar.Controls.Add(Me.UpDowns)
+		Me.ProgressAndTrackBar.Location = New System.Drawing.Point(4, 21)
+		Me.ProgressAndTrackBar.Name = "ProgressAndTrackBar"
+		Me.ProgressAndTrackBar.Size = New System.Drawing.Size(680, 431)
+		Me.ProgressAndTrackBar.TabIndex = 2
+		Me.ProgressAndTrackBar.Text = "Progress & TrackBar"
+		Me.ProgressAndTrackBar.Visible = False
 		'
 		'comboBox3
 		'
@@ -1733,7 +1733,7 @@ Partial Public Class AllControlsTest
 		Me.CheckBoxes.ResumeLayout(False)
 		Me.Statics.ResumeLayout(False)
 		Me.Panel.ResumeLayout(False)
-		Me.Progresses1.ResumeLayout(False)
+		Me.ProgressAndTrackBar.ResumeLayout(False)
 		CType(Me.trackBar7, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.trackBar6, System.ComponentModel.ISupportInitialize).EndInit()
 		CType(Me.trackBar5, System.ComponentModel.ISupportInitialize).EndInit()

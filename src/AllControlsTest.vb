@@ -159,10 +159,6 @@ Partial Public Class AllControlsTest
     Friend WithEvents LeftRadio As System.Windows.Forms.RadioButton
     Friend WithEvents CheckBoxes As System.Windows.Forms.GroupBox
     Friend WithEvents GetCheckBox As System.Windows.Forms.Button
-	''' <summary>
-	''' Progresses is a GroupBox, while Progresses1 further down is a TabPage. The suffix is the
-	''' only thing telling them apart.
-	''' </summary>
 	Friend WithEvents Progresses As System.Windows.Forms.GroupBox
 	Friend WithEvents SetCheckBox As System.Windows.Forms.Button
     Friend WithEvents SystemCheck As System.Windows.Forms.CheckBox
@@ -203,7 +199,7 @@ Partial Public Class AllControlsTest
     Friend WithEvents NormalLabel As System.Windows.Forms.Label
     Friend WithEvents Labels As System.Windows.Forms.GroupBox
     Friend WithEvents LinkLabels As System.Windows.Forms.GroupBox
-    Friend WithEvents Progresses1 As System.Windows.Forms.TabPage
+    Friend WithEvents ProgressAndTrackBar As System.Windows.Forms.TabPage
     Friend WithEvents comboBox3 As System.Windows.Forms.ComboBox
     Friend WithEvents dateTimePicker2 As System.Windows.Forms.DateTimePicker
     Friend WithEvents domainUpDown1 As System.Windows.Forms.DomainUpDown

@@ -39,7 +39,7 @@ Public Class AllControlsTestTests
     <Fact>
     Public Sub StepProgress_MovesEachOfTheFiveBarsBy10()
         Using form As AllControlsTest = ShowForm(New SkinPPDotNetClass())
-            form.tabControl1.SelectedTab = form.Progresses1
+            form.tabControl1.SelectedTab = form.ProgressAndTrackBar
             Dim bars As ProgressBar() = {form.ColorProgress, form.ShowTextProgressColor, form.SmoothProgress, form.ShowTextProgressImage, form.SubsectionProgress}
             Dim expected As Integer() = bars.Select(Function(bar) bar.Value + 10).ToArray()
 
@@ -52,7 +52,7 @@ Public Class AllControlsTestTests
     <Fact>
     Public Sub StepProgress_StopsAtMaximumThenStartsAgainFromZero()
         Using form As AllControlsTest = ShowForm(New SkinPPDotNetClass())
-            form.tabControl1.SelectedTab = form.Progresses1
+            form.tabControl1.SelectedTab = form.ProgressAndTrackBar
             form.ColorProgress.Value = 30
             form.SubsectionProgress.Maximum = 55
             form.SmoothProgress.Value = 90
