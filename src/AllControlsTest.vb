@@ -47,8 +47,7 @@ Partial Public Class AllControlsTest
 
 	''' <summary>
 	''' Every field below is WithEvents, so Handles clauses elsewhere in the class bind through
-	''' these exact names. Renaming a field without updating its Handles clauses stops those
-	''' handlers from firing.
+	''' these exact names, and a renamed field must be renamed in its Handles clauses too.
 	''' </summary>
 	Friend WithEvents tabControl5 As System.Windows.Forms.TabControl
 	Friend WithEvents TabControls As System.Windows.Forms.TabPage
