@@ -52,7 +52,7 @@ Partial Public Class AllControlsTest
     ''' throws. A full bar starts again from 0, so with Maximum 100 the values go 90, 100, 10, 20,
     ''' and the empty bar is never shown.
     ''' </summary>
-    Private Sub ProgressStep(ByRef progress As ProgressBar)
+    Private Sub ProgressStep(ByVal progress As ProgressBar)
         Dim i As Integer = progress.Value
         If progress.Value >= progress.Maximum Then
             progress.Value = 0
